@@ -12,8 +12,8 @@ Module PDesign
     ''' is 120 after LoadPDesignClock runs from zero. Nothing checks capacity here, so PDesignClock
     ''' must already have room for every record.
     ''' </summary>
-    Private Sub StuffPDesign(ByVal InPut As String)
-        PDesignClock(PdesignClockCnt) = InPut
+    Private Sub StuffPDesign(ByVal Record As String)
+        PDesignClock(PdesignClockCnt) = Record
         PdesignClockCnt += 1
     End Sub
 

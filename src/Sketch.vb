@@ -10,8 +10,8 @@ Module Sketch
     ''' Stores the record at SketchClockCnt and then increments it, with no capacity check.
     ''' SketchClock needs at least 66 slots for this list.
     ''' </summary>
-    Private Sub StuffSketch(ByVal InPut As String)
-        SketchClock(SketchClockCnt) = InPut
+    Private Sub StuffSketch(ByVal Record As String)
+        SketchClock(SketchClockCnt) = Record
         SketchClockCnt += 1
     End Sub
 
