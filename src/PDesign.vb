@@ -70,8 +70,6 @@ Module PDesign
         StuffPDesign("32,Pic,p260.png,LC,Mouse,982,487,,LC on Spline Icon to turn it off,None,,")
         StuffPDesign("33,Pic,p265.png,LC,Mouse,979,144,,LC on the Exit Workbench Icon,None,,")
 
-        ' Besides LC, DC and RC, the action field also takes ROTATE, CENTER, ZOOM and NONE. The
-        ' coordinates of these steps are a single X,Y pair like every other step.
         StuffPDesign("34,Pic,p270.png,LC,Mouse,980,110,,LC on the Part Design Icon,None,,")
         StuffPDesign("35,Pic,p271.png,LC,Mouse,796,514,,LC on the Generative Shape Workbench,None,,")
         StuffPDesign("36,Pic,p272.png,LC,Mouse,978,308,,LC on the Plane Icon,None,,")
@@ -94,6 +92,8 @@ Module PDesign
         StuffPDesign("51,Pic,p335.png,LC,Mouse,837,752,,LC on the Dynamic Sectioning Icon,None,,")
         StuffPDesign("52,Pic,p340.png,LC,Mouse,494,546,,LC on the YZ Plane,None,,")
         StuffPDesign("53,Pic,p345.png,LC,Mouse,843,754,,LC on the Dynamic Sectioning Icon to deactivate it,None,,")
+        ' Besides LC, DC and RC, the action field also takes ROTATE, CENTER, ZOOM and NONE. The
+        ' coordinates of these steps are a single X,Y pair like every other step.
         StuffPDesign("54,Pic,p348.png,ROTATE,Mouse,487,268,,MH and RH and drag your mouse down,None,,")
 
         StuffPDesign("55,Pic,p350.png,LC,Mouse,981,681,,LC on the Thickness Icon,None,,")
@@ -119,8 +119,6 @@ Module PDesign
 
         StuffPDesign("73,Pic,p460.png,LC,Mouse,979,109,,LC on the Part Design Icon,None,,")
         StuffPDesign("74,Pic,p465.png,LC,Mouse,801,512,,LC on the Generative Shape Design Workbench,None,,")
-        ' Steps 101 to 104 open a saved part file. The name in the instruction of step 103 ends
-        ' with a trailing space that belongs to the field text.
         StuffPDesign("75,Pic,p470.png,LC,Mouse,789,82,,LC on the black arrow,None,,")
         StuffPDesign("76,Pic,p475.png,LC,Mouse,804,143,,LC on the Extract Icon,None,,")
         StuffPDesign("77,Pic,p480.png,LC,Mouse,581,442,,LC on the inside wall to extract that surface from our solid,None,,")
@@ -148,6 +146,8 @@ Module PDesign
         StuffPDesign("99,Pic,p566.png,LC,OK,158,351,,LC on Hide/Show,None,,")
         StuffPDesign("100,Pic,p570.png,LC,Mouse,557,751,,LC on the Iso View,None,,")
 
+        ' Steps 101 to 104 open a saved part file. The name in the instruction of step 103 ends
+        ' with a trailing space that belongs to the field text.
         StuffPDesign("101,Pic,p580.png,LC,Mouse,85,41,,LC on File,None,,")
         StuffPDesign("102,Pic,p585.png,LC,Mouse,113,113,,LC on Open,None,,")
         StuffPDesign("103,Pic,p590.png,LC,OK,316,385,,LC on Water Bottle Starter.CATPart ,None,,")
